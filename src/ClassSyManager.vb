@@ -243,9 +243,9 @@ L0:
 
         Dim strgf As String = KeyVALjk
         pf = str1 & "\" & KeyFileName
-        If File.Exists(pf) = False Then
+        If IO.File.Exists(pf) = False Then
         Else
-            File.Delete(pf)
+            IO.File.Delete(pf)
         End If
         Dim sw As New StreamWriter(pf, False)
         sw.Write(strgf)
