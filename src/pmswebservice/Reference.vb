@@ -15,7 +15,7 @@ Namespace pmswebservice
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = System.Configuration.ConfigurationManager.AppSettings("PmsGuidSourceNet4_pmswebservice_Service")
+            Me.Url = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None).AppSettings.Settings("PmsGuidSourceNet4_pmswebservice_Service").Value
         End Sub
         
         '''<remarks/>

@@ -22,7 +22,7 @@ Namespace com.telsavia
         '''<remarks/>
         Public Sub New()
             MyBase.New
-            Me.Url = System.Configuration.ConfigurationManager.AppSettings("PmsGuidSourceNet4_com_telsavia_pmsWebService")
+            Me.Url = System.Configuration.ConfigurationManager.OpenExeConfiguration(System.Configuration.ConfigurationUserLevel.None).AppSettings.Settings("PmsGuidSourceNet4_com_telsavia_pmsWebService").Value
         End Sub
         
         '''<remarks/>
