@@ -94,7 +94,7 @@ L0:
         On Error GoTo L2
         If CheckOnlineOnly = True Then JK_LoadWebserviceForGuidCreation = "" : check = 6 : ServerErrorMsg = ASC1.GateServerError : Exit Function
 L1:
-        JK_ApplicationLogWritterText("xx1: =" & Err.GetException.ToString)
+        JK_ApplicationLogWritterText("xx1: =" & Err.GetException?.ToString)
         On Error GoTo L2
         If CheckOnlineOnly = True Then
             JK_LoadWebserviceForGuidCreation = "" : check = 0

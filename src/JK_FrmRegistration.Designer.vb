@@ -41,6 +41,7 @@ Partial Class JK_FrmRegistration
         Me.Label6.Size = New System.Drawing.Size(75, 13)
         Me.Label6.TabIndex = 7
         Me.Label6.Text = "License No. : "
+        Me.Label6.Visible = False
         '
         'Label7
         '
@@ -50,6 +51,7 @@ Partial Class JK_FrmRegistration
         Me.Label7.Size = New System.Drawing.Size(65, 13)
         Me.Label7.TabIndex = 8
         Me.Label7.Text = "Valid Till : "
+        Me.Label7.Visible = False
         '
         'Label1
         '
