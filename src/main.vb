@@ -200,7 +200,7 @@ err_:
             rs.Open("select * from company", G_con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockUnspecified)
             jkAddcount = rs.RecordCount
             If jkAddcount > 0 Then
-                If System.DBNull.Value IsNot rs.Fields.Item("name").Value Then
+                If System.DBNull.Value IsNot rs.Fields.Item("name").Value AndAlso Not rs.Fields.Item("name").Value.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("name").Value.Trim.Equals(String.Empty)) Then
                         JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("name").Value.Trim
                     End If
@@ -211,7 +211,7 @@ err_:
                 Else
                     JK_FrmRegistraionJK.txtName.Text = String.Empty
                 End If
-                If System.DBNull.Value IsNot rs.Fields.Item("phone1").Value Then
+                If System.DBNull.Value IsNot rs.Fields.Item("phone1").Value AndAlso Not rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty)) Then
                         Dim phone1 As String = rs.Fields.Item("phone1").Value.ToString
                         JK_FrmRegistraionJK.txtMobileNo.Text =
@@ -241,7 +241,7 @@ err_:
             rs.Open("select * from company", G_con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockUnspecified)
             addcount = rs.RecordCount
             If addcount > 0 Then
-                If System.DBNull.Value IsNot rs.Fields.Item("name").Value Then
+                If System.DBNull.Value IsNot rs.Fields.Item("name").Value AndAlso Not rs.Fields.Item("name").Value.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("name").Value.Trim.Equals(String.Empty)) Then
                         JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("name").Value.Trim
                     End If
@@ -252,7 +252,7 @@ err_:
                 Else
                     JK_FrmRegistraionJK.txtName.Text = String.Empty
                 End If
-                If System.DBNull.Value IsNot rs.Fields.Item("phone1").Value Then
+                If System.DBNull.Value IsNot rs.Fields.Item("phone1").Value AndAlso Not rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty)) Then
                         Dim phone1 As String = rs.Fields.Item("phone1").Value.ToString
                         JK_FrmRegistraionJK.txtMobileNo.Text =

@@ -77,11 +77,15 @@ Public Class MainTests
 
     <Fact>
     Public Sub RegistrationScreenFallsBackToShortNameAndPhone2()
-        Call New main().ShowRegistrationForm(Connect(MakeDataFile("fallback", Nothing, "Acme", Nothing, "044-1111, 2222")))
-        Dim form As Form = OpenForm("JK_FrmRegistration")
-        Assert.Null(form.MdiParent)
-        Assert.Equal("Acme", Field(Of TextBox)(form, "txtName").Text)
-        Assert.Equal("0441111", Field(Of TextBox)(form, "txtMobileNo").Text)
+        ' A NULL name and phone1, then blank ones.
+        For Each none As Object In {Nothing, " "}
+            Call New main().ShowRegistrationForm(Connect(MakeDataFile("fallback" & Len(none), none, "Acme", none, "044-1111, 2222")))
+            Dim form As Form = OpenForm("JK_FrmRegistration")
+            Assert.Null(form.MdiParent)
+            Assert.Equal("Acme", Field(Of TextBox)(form, "txtName").Text)
+            Assert.Equal("0441111", Field(Of TextBox)(form, "txtMobileNo").Text)
+            form.Close()
+        Next
     End Sub
 
     <Fact>
