@@ -193,17 +193,11 @@ err_:
         If RegNo = "" Then
             JK_FrmRegistraionJK.Label6.Visible = False
             JK_FrmRegistraionJK.txtLicenseNo.Text = ""
-            Dim rs As ADODB.Recordset
-            Dim jkAddcount As Integer
-            rs = New ADODB.Recordset
-            jkAddcount = 0
+            Dim rs As New ADODB.Recordset
             rs.Open("select * from company", G_con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockUnspecified)
-            jkAddcount = rs.RecordCount
-            If jkAddcount > 0 Then
+            If rs.RecordCount > 0 Then
                 If System.DBNull.Value IsNot rs.Fields.Item("name").Value AndAlso Not rs.Fields.Item("name").Value.Trim.Equals(String.Empty) Then
-                    If Not (rs.Fields.Item("name").Value.Trim.Equals(String.Empty)) Then
-                        JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("name").Value.Trim
-                    End If
+                    JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("name").Value.Trim
                 ElseIf System.DBNull.Value IsNot rs.Fields.Item("shortName").Value And JK_FrmRegistraionJK.txtName.Text.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("shortName").Value.Trim.Equals(String.Empty)) Then
                         JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("shortName").Value.Trim
@@ -212,18 +206,16 @@ err_:
                     JK_FrmRegistraionJK.txtName.Text = String.Empty
                 End If
                 If System.DBNull.Value IsNot rs.Fields.Item("phone1").Value AndAlso Not rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty) Then
-                    If Not (rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty)) Then
-                        Dim phone1 As String = rs.Fields.Item("phone1").Value.ToString
-                        JK_FrmRegistraionJK.txtMobileNo.Text =
-                            New String(phone1.Substring(0, IIf(phone1.IndexOf(",") > 0, phone1.IndexOf(","), phone1.Length)).
-                                Select(Function(c) c).Where(Function(c) Char.IsDigit(c)).ToArray)
-                    End If
+                    Dim phone1 As String = rs.Fields.Item("phone1").Value.ToString
+                    JK_FrmRegistraionJK.txtMobileNo.Text =
+                        New String(phone1.Substring(0, IIf(phone1.IndexOf(",") > 0, phone1.IndexOf(","), phone1.Length)).
+                            Where(Function(c) Char.IsDigit(c)).ToArray)
                 ElseIf System.DBNull.Value IsNot rs.Fields.Item("phone2").Value And JK_FrmRegistraionJK.txtMobileNo.Text.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("phone2").Value.Trim.Equals(String.Empty)) Then
                         Dim phone2 As String = rs.Fields.Item("phone2").Value.ToString
                         JK_FrmRegistraionJK.txtMobileNo.Text =
                             New String(phone2.Substring(0, IIf(phone2.IndexOf(",") > 0, phone2.IndexOf(","), phone2.Length)).
-                                Select(Function(c) c).Where(Function(c) Char.IsDigit(c)).ToArray)
+                                Where(Function(c) Char.IsDigit(c)).ToArray)
                     End If
                 Else
                     JK_FrmRegistraionJK.txtMobileNo.Text = String.Empty
@@ -234,17 +226,11 @@ err_:
             JK_FrmRegistraionJK.Label6.Text = JK_FrmRegistraionJK.Label6.Text & RegNo
             JK_FrmRegistraionJK.Label6.Visible = True
             JK_FrmRegistraionJK.txtLicenseNo.Text = RegNo
-            Dim rs As ADODB.Recordset
-            Dim addcount As Integer
-            rs = New ADODB.Recordset
-            addcount = 0
+            Dim rs As New ADODB.Recordset
             rs.Open("select * from company", G_con, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockUnspecified)
-            addcount = rs.RecordCount
-            If addcount > 0 Then
+            If rs.RecordCount > 0 Then
                 If System.DBNull.Value IsNot rs.Fields.Item("name").Value AndAlso Not rs.Fields.Item("name").Value.Trim.Equals(String.Empty) Then
-                    If Not (rs.Fields.Item("name").Value.Trim.Equals(String.Empty)) Then
-                        JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("name").Value.Trim
-                    End If
+                    JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("name").Value.Trim
                 ElseIf System.DBNull.Value IsNot rs.Fields.Item("shortName").Value And JK_FrmRegistraionJK.txtName.Text.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("shortName").Value.Trim.Equals(String.Empty)) Then
                         JK_FrmRegistraionJK.txtName.Text = rs.Fields.Item("shortName").Value.Trim
@@ -253,18 +239,16 @@ err_:
                     JK_FrmRegistraionJK.txtName.Text = String.Empty
                 End If
                 If System.DBNull.Value IsNot rs.Fields.Item("phone1").Value AndAlso Not rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty) Then
-                    If Not (rs.Fields.Item("phone1").Value.Trim.Equals(String.Empty)) Then
-                        Dim phone1 As String = rs.Fields.Item("phone1").Value.ToString
-                        JK_FrmRegistraionJK.txtMobileNo.Text =
-                            New String(phone1.Substring(0, IIf(phone1.IndexOf(",") > 0, phone1.IndexOf(","), phone1.Length)).
-                                Select(Function(c) c).Where(Function(c) Char.IsDigit(c)).ToArray)
-                    End If
+                    Dim phone1 As String = rs.Fields.Item("phone1").Value.ToString
+                    JK_FrmRegistraionJK.txtMobileNo.Text =
+                        New String(phone1.Substring(0, IIf(phone1.IndexOf(",") > 0, phone1.IndexOf(","), phone1.Length)).
+                            Where(Function(c) Char.IsDigit(c)).ToArray)
                 ElseIf System.DBNull.Value IsNot rs.Fields.Item("phone2").Value And JK_FrmRegistraionJK.txtMobileNo.Text.Trim.Equals(String.Empty) Then
                     If Not (rs.Fields.Item("phone2").Value.Trim.Equals(String.Empty)) Then
                         Dim phone2 As String = rs.Fields.Item("phone2").Value.ToString
                         JK_FrmRegistraionJK.txtMobileNo.Text =
                             New String(phone2.Substring(0, IIf(phone2.IndexOf(",") > 0, phone2.IndexOf(","), phone2.Length)).
-                                Select(Function(c) c).Where(Function(c) Char.IsDigit(c)).ToArray)
+                                Where(Function(c) Char.IsDigit(c)).ToArray)
                     End If
                 Else
                     JK_FrmRegistraionJK.txtMobileNo.Text = String.Empty
