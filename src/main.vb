@@ -118,8 +118,6 @@ err_:
     Public Sub JK_LoadMain(ByVal OperatorName As String, ByVal R_Con As ADODB.Connection, ByVal CheckLicNo As Boolean, Optional ByRef R_pwd As String = "", Optional ByRef R_file As String = "")
         On Error GoTo err_
 
-        Dim objEncrypt As Encrypt = New Encrypt
-
         If (OperatorName <> "") Then
             LoginOperator = OperatorName
         End If
@@ -177,7 +175,7 @@ err_:
             Dim mr As MsgBoxResult
             mr = MsgBox("Please run the program as administrator to perform registration " &
                         "operation. Would you like to show registration form without " &
-                        "administrator privilege ?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, MsgBoxStyle), "Registration")
+                        "administrator privilege ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Registration")
             If mr = MsgBoxResult.No Then
                 Exit Sub
             End If
@@ -285,7 +283,7 @@ err_:
             Dim mr As MsgBoxResult
             mr = MsgBox("Please run the program as administrator to perform registration " &
                         "operation. Would you like to show registration form without " &
-                        "administrator privilege ?", CType(MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, MsgBoxStyle), "Registration")
+                        "administrator privilege ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, "Registration")
             If mr = MsgBoxResult.No Then
                 Exit Sub
             End If
@@ -400,17 +398,13 @@ err_:
 
     Public Function jkWSCheckServices(ByVal jkServiceType As Integer, ByVal jkPartyReg As String, ByVal jkCurrentDate As String, ByVal jkCheckRegistrationValidity As Boolean) As String
         Dim jkCheckServiceCall As com.telsavia.pmsWebService = New com.telsavia.pmsWebService
-        Dim jkReturnValue As String = ""
-        jkReturnValue = jkCheckServiceCall.asWSCheckServices(jkServiceType, jkPartyReg, jkCurrentDate, jkCheckRegistrationValidity)
-        Return jkReturnValue
+        Return jkCheckServiceCall.asWSCheckServices(jkServiceType, jkPartyReg, jkCurrentDate, jkCheckRegistrationValidity)
     End Function
 
     'to check software updates
     Public Function jkVerifySoftwareUpdate()
         Dim jkCheckServiceCall As pmswebservice.Service = New pmswebservice.Service
-        Dim jkReturnValue As String = ""
-        jkReturnValue = jkCheckServiceCall.VerifySoftwareUpdate(getGUID)
-        Return jkReturnValue
+        Return jkCheckServiceCall.VerifySoftwareUpdate(getGUID)
     End Function
 
     Public Function jkReturnListOfFileToRestore_MultiReg(ByVal jkRegNo As String, ByVal jkFilePrefix As String)
