@@ -35,9 +35,9 @@ ByVal wParam As Integer, ByRef lParam As Integer) As Integer
                        "user32" (ByVal hwnd As Integer, _
                                  ByRef lpRect As RECT) As Integer
     Public Structure RECT
-        Public Left_Renamed As Integer
+        Public Left As Integer
         Public Top As Integer
-        Public Right_Renamed As Integer
+        Public Right As Integer
         Public bottom As Integer
     End Structure
     Public Sub JK_LoadGuidInformation(ByRef RegNo As String, ByRef HDSignature As String, ByRef Guid As String, ByRef Vdate As String, ByRef Nsystem As String, Optional ByVal info As String = "")
@@ -183,8 +183,8 @@ ByVal wParam As Integer, ByRef lParam As Integer) As Integer
     End Function
     Public Function KeyF(ByVal K As System.Windows.Forms.KeyPressEventArgs) As Int32
         On Error Resume Next
-        ' Enter (13) is turned into Tab to move focus forward.
-        If Asc(K.KeyChar) = 13 Then
+        ' Enter is turned into Tab to move focus forward.
+        If K.KeyChar = ControlChars.Cr Then
             SendKeys.Send(vbTab)
         End If
     End Function
@@ -239,7 +239,7 @@ ByVal wParam As Integer, ByRef lParam As Integer) As Integer
             Try
                 ' A network being available does not prove internet access. A name lookup is
                 ' tried, and any failure returns 0.
-                Dim myEntry As Net.IPHostEntry = Net.Dns.GetHostEntry("www.google.com")
+                Net.Dns.GetHostEntry("www.google.com")
                 Return 1
             Catch ex As Exception
                 Return 0
