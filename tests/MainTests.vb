@@ -1,4 +1,4 @@
-''' <summary>The jobs of the main class, called as a host calls them.</summary>
+''' <summary>What the main class offers a host, called as a host calls it.</summary>
 Public Class MainTests
     Inherits HostTest
 
@@ -10,7 +10,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub LoadsTheLicenceHeldForADataFile()
-        Dim file As String = MakeDataFile("job1")
+        Dim file As String = MakeDataFile("held")
         Dim con As ADODB.Connection = Connect(file)
         Dim host As New main(con, "admin")
         Assert.Equal(file, host.Proinfo)
@@ -43,9 +43,9 @@ Public Class MainTests
 
     <Fact>
     Public Sub StartUpOpensTheDataFileAndFindsNoLicence()
-        MakeDataFile("job4")
+        MakeDataFile("startup")
         Dim host As New main()
-        Assert.Equal({Title & ": you are invalid user"}, Messages(Sub() host.JK_LoadMain("admin", Nothing, True, "pwd", "data\job4")))
+        Assert.Equal({Title & ": you are invalid user"}, Messages(Sub() host.JK_LoadMain("admin", Nothing, True, "pwd", "data\startup")))
         Assert.True(OpenForm("JK_FrmRegistration").Visible)
         Assert.DoesNotContain("Exception", LogText())
     End Sub
@@ -66,7 +66,7 @@ Public Class MainTests
     Public Sub RegistrationScreenIsFilledFromTheCompany()
         Dim parent As New Form With {.IsMdiContainer = True}
         parent.Show()
-        Call New main().ShowRegistrationForm(Connect(MakeDataFile("job5")), "admin", parent)
+        Call New main().ShowRegistrationForm(Connect(MakeDataFile("screen")), "admin", parent)
         Dim form As Form = OpenForm("JK_FrmRegistration")
         Assert.Same(parent, form.MdiParent)
         Assert.Equal("Acme Traders", Field(Of TextBox)(form, "txtName").Text)
@@ -90,7 +90,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub ShowsTheRegistrationWithMobileNoAndEmail()
-        Call New main().ShowAutoRegistrationForm(Connect(MakeDataFile("job6")), "admin")
+        Call New main().ShowAutoRegistrationForm(Connect(MakeDataFile("auto")), "admin")
         Assert.True(OpenForm("JK_FrmRegistrationWithMnEid").Visible)
     End Sub
 
@@ -98,7 +98,7 @@ Public Class MainTests
     Public Sub RegisterFromEitherFormShowsTheServersRefusal()
         StartServer()
         Dim host As New main()
-        Dim con As ADODB.Connection = Connect(MakeDataFile("job7"))
+        Dim con As ADODB.Connection = Connect(MakeDataFile("register"))
         host.ShowRegistrationForm(con, "admin")
         host.ShowAutoRegistrationForm(con, "admin")
         Field(Of TextBox)(OpenForm("JK_FrmRegistrationWithMnEid"), "txtEmail").Text = "owner@example.com"
@@ -113,7 +113,7 @@ Public Class MainTests
 
     <Fact>
     Public Sub VerifyingWithNothingStoredGivesZeroWithoutAskingTheServer()
-        Assert.Equal(0, New main().JK_LicenceVerify("", "", True, "", "", Connect(MakeDataFile("job8"))))
+        Assert.Equal(0, New main().JK_LicenceVerify("", "", True, "", "", Connect(MakeDataFile("verify"))))
     End Sub
 
     <Fact>
@@ -129,11 +129,11 @@ Public Class MainTests
 
     <Fact>
     Public Sub InstallsTheLastLineOfAKeyFileUnderTheDataFile()
-        Dim host As New main(Connect(MakeDataFile("job10")))
+        Dim host As New main(Connect(MakeDataFile("keyfile")))
         Directory.CreateDirectory(Path.Combine(Beside, "RegKeySet"))
         File.WriteAllText(Path.Combine(Beside, "RegKeySet", "KEY.TXT"), "an old line" & vbCrLf & KeyFileValue & vbCrLf)
         Assert.Equal(KeyFileValue, host.jkCreateGuidByKeyFile("KEY.TXT", True))
-        Assert.Equal(KeyFileValue, Registry.GetValue("HKEY_LOCAL_MACHINE\" & LicenceKey & "\data\job10.mdb", "MyOperatorUser", Nothing))
+        Assert.Equal(KeyFileValue, Registry.GetValue("HKEY_LOCAL_MACHINE\" & LicenceKey & "\data\keyfile.mdb", "MyOperatorUser", Nothing))
         Assert.False(Directory.Exists(Path.Combine(Beside, "RegKeySet")))
     End Sub
 
